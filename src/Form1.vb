@@ -82,6 +82,7 @@ Public Class Form1
             'controllo se info c'è già o no e lo cancello se esiste o do errore
             start = HTML.IndexOf("<p><font=""Tahoma") 'cerco informazione iniziale
             enddd = HTML.IndexOf("</font></p>") 'cerco informazione finale
+            If start = -1 Or enddd = -1 Then MsgBox("Informazioni non trovate nella lista!") : Exit Sub
             HTML = HTML.Remove(start, enddd + "</font></p>".Length - start) 'cancello
 
             'preparo dati
@@ -109,6 +110,7 @@ Public Class Form1
 
             'devo intercettare 2 punti: il punto di inizio pieno vuoto alternato e la fine della riga <tr>...</tr> per inserire il resto, questo punto possiamo chiamarlo endIS
             start1 = HTML.IndexOf("<td>" & i.ToString.PadLeft(3, "0") & "</td>")
+            If start1 = -1 Then MsgBox("N° " & i.ToString.PadLeft(3, "0") & " non trovato nella lista!") : Exit Sub
             ' The search starts at the number cell, so this finds the first image cell of that
             ' same row. Cells before it are left as they are.
             start2 = HTML.IndexOf("<td align=""center""><img src=", start1)

@@ -111,6 +111,14 @@ Public Class Form1Tests
             Dim row5 = MarkedRow("005", "", "", "pkball.png", "shiny.png", "abnascosta.png", "boy.png", "girl.png", "megapietra.png", "evento.png")
             Assert.Equal(before.Replace(untouched, row5), File.ReadAllText(List))
         End Using
+
+        Dim withoutRow0 = File.ReadAllText(List).Replace(Row(List, "000"), "")
+        File.WriteAllText(List, withoutRow0)
+        Using form = ShownForm()
+            form.ChkVisto.Checked = True
+            Save(form)
+        End Using
+        Assert.Equal(withoutRow0, File.ReadAllText(List))
     End Sub
 
     <Fact>
@@ -128,6 +136,14 @@ Public Class Form1Tests
             Save(form)
             Assert.Equal(written, Part(List, "<p>", "</p>"))
         End Using
+
+        Dim withoutInfo = File.ReadAllText(List).Replace(Part(List, "<p>", "</p>"), "")
+        File.WriteAllText(List, withoutInfo)
+        Using form = ShownForm()
+            form.ChkInfo.Checked = True
+            Save(form)
+        End Using
+        Assert.Equal(withoutInfo, File.ReadAllText(List))
     End Sub
 
     <Fact>
