@@ -38,8 +38,8 @@ Public Class Form1
         ss = Nothing
 
         ' An empty or blank file leaves letturatemp as Nothing, which equals "" here, so the
-        ' default list is used.
-        If letturatemp = "" Then
+        ' default list is used. So is a page that is no longer there.
+        If letturatemp = "" Or Not File.Exists(letturatemp) Then
             letturadefinitiva = Application.StartupPath & "\pkmlist\lista.html"
         Else
             letturadefinitiva = letturatemp

@@ -72,6 +72,10 @@ Public Class Form1Tests
             Assert.Equal(Enumerable.Range(0, 720), form.Cmb1.Items.Cast(Of Integer))
             Assert.Equal(Enumerable.Range(0, 720), form.Cmb2.Items.Cast(Of Integer))
         End Using
+        File.WriteAllText(Ini, Path.Combine(Folder, "moved.html"))
+        Using form = ShownForm()
+            Assert.Equal(Application.StartupPath & "\pkmlist\lista.html", form.TxtFileLista.Text)
+        End Using
         File.WriteAllText(Ini, "ignored.html" & vbCrLf & List & vbCrLf)
         Using form = ShownForm()
             Assert.Equal(List, form.TxtFileLista.Text)
