@@ -223,7 +223,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles CmdApriLista.Click
+    Private Sub CmdApriLista_Click(sender As System.Object, e As System.EventArgs) Handles CmdApriLista.Click
         OpenFileDialog1.ShowDialog()
         Dim Percorso As String
         Percorso = OpenFileDialog1.FileName
