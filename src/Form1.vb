@@ -47,14 +47,14 @@ Public Class Form1
 
             TxtFileLista.Text = letturadefinitiva
 
-            Dim sw As New StreamReader(TxtFileLista.Text)
-            Do Until sw.EndOfStream
+            Dim sr As New StreamReader(TxtFileLista.Text)
+            Do Until sr.EndOfStream
                 ' ReadLine drops line breaks, so the whole page is held as one line. It is written
                 ' back that way on save.
-                HTML = HTML & sw.ReadLine
+                HTML = HTML & sr.ReadLine
             Loop
-            sw.Close()
-            sw = Nothing
+            sr.Close()
+            sr = Nothing
 
             OpenFileDialog1.Filter = "Pagina web|*.html"
 
@@ -234,12 +234,12 @@ Public Class Form1
             TxtFileLista.Text = "CARICAMENTO..."
             ' Reading appends to HTML, so the previous page must be cleared first.
             HTML = ""
-            Dim sw As New StreamReader(Percorso)
-            Do Until sw.EndOfStream
-                HTML = HTML & sw.ReadLine
+            Dim sr As New StreamReader(Percorso)
+            Do Until sr.EndOfStream
+                HTML = HTML & sr.ReadLine
             Loop
-            sw.Close()
-            sw = Nothing
+            sr.Close()
+            sr = Nothing
             TxtFileLista.Text = Percorso
         End If
     End Sub
