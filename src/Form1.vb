@@ -77,7 +77,7 @@ Public Class Form1
         'controllo se info è spuntato
         If ChkInfo.Checked() = True Then
             Dim start As Integer, enddd As Integer 'indici iniziali e finali
-            Dim pezzo, infota, infovera As String
+            Dim pezzo, infoall, infover As String
 
             'controllo se info c'è già o no e lo cancello se esiste o do errore
             start = HTML.IndexOf("<p><font=""Tahoma") 'cerco informazione iniziale
@@ -86,11 +86,11 @@ Public Class Form1
             HTML = HTML.Remove(start, enddd + "</font></p>".Length - start) 'cancello
 
             'preparo dati
-            infota = txtall.Text
-            infovera = txtver.Text
+            infoall = txtall.Text
+            infover = txtver.Text
             ' Only "é" is turned into an entity. All other text goes into the page as typed.
-            infovera = infovera.Replace("é", "&eacute;") 'cambio caratteri speciali
-            pezzo = "<p><font=""Tahoma"">Allenatore: " & infota & "<br>Versione: " & infovera & "</font></p>" 'pezzo informazioni da aggiungere
+            infover = infover.Replace("é", "&eacute;") 'cambio caratteri speciali
+            pezzo = "<p><font=""Tahoma"">Allenatore: " & infoall & "<br>Versione: " & infover & "</font></p>" 'pezzo informazioni da aggiungere
 
             HTML = HTML.Insert(start, pezzo) 'inserisco informazioni
         End If
