@@ -86,8 +86,8 @@ Public Class Form1
             HTML = HTML.Remove(start, enddd + "</font></p>".Length - start) 'cancello
 
             'preparo dati
-            infoall = txtall.Text
-            infover = txtver.Text
+            infoall = Txtall.Text
+            infover = Txtver.Text
             ' Only "é" is turned into an entity. All other text goes into the page as typed.
             infover = infover.Replace("é", "&eacute;") 'cambio caratteri speciali
             pezzo = "<p><font=""Tahoma"">Allenatore: " & infoall & "<br>Versione: " & infover & "</font></p>" 'pezzo informazioni da aggiungere
