@@ -191,12 +191,11 @@ Public Class Form1
                                txt_Femmina & txt_Megapietra & txt_Evento & txt_Note)
         Next
 
-        Dim text As String = HTML
         Dim PathF As String = TxtFileLista.Text 'il posto dove salvo il file
 
         Dim wsw As New StreamWriter(PathF, False) 'WriteStream 
 
-        wsw.WriteLine(text) 'Scrivo il testo di prima
+        wsw.WriteLine(HTML) 'Scrivo il testo di prima
 
         wsw.Flush() 'aggiorno il file html
 
