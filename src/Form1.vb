@@ -45,18 +45,18 @@ Public Class Form1
             letturadefinitiva = letturatemp
         End If
 
-            TxtFileLista.Text = letturadefinitiva
+        TxtFileLista.Text = letturadefinitiva
 
-            Dim sr As New StreamReader(TxtFileLista.Text)
-            Do Until sr.EndOfStream
-                ' ReadLine drops line breaks, so the whole page is held as one line. It is written
-                ' back that way on save.
-                HTML = HTML & sr.ReadLine
-            Loop
-            sr.Close()
-            sr = Nothing
+        Dim sr As New StreamReader(TxtFileLista.Text)
+        Do Until sr.EndOfStream
+            ' ReadLine drops line breaks, so the whole page is held as one line. It is written
+            ' back that way on save.
+            HTML = HTML & sr.ReadLine
+        Loop
+        sr.Close()
+        sr = Nothing
 
-            OpenFileDialog1.Filter = "Pagina web|*.html"
+        OpenFileDialog1.Filter = "Pagina web|*.html"
 
     End Sub
 
